@@ -41,11 +41,10 @@ Public Class frmQuestion
         judge(-dblPassPts)
     End Sub
 
-    'Adds the points to the player who buzzed in and closes the window; before a buzz it does nothing.
+    'Adds the points to the player who buzzed in and closes the window. Yes and No show only once a
+    'player has buzzed in, so before that they do nothing.
     Private Sub judge(dblPts As Double)
         Select Case intPlayer
-            Case 0
-                Exit Sub
             Case 1
                 dblP1Score += dblPts
             Case 2
