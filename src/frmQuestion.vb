@@ -55,11 +55,15 @@ Public Class frmQuestion
         Me.Close()
     End Sub
 
-    'Shows the scores on the board and enables it again, however the window is closed.
+    'Shows the scores on the board and enables it again, however the window is closed. After the
+    '30th tile, Final Jeopardy begins.
     Private Sub frmQuestion_FormClosed(sender As Object, e As FormClosedEventArgs) Handles Me.FormClosed
         frmPlay.lblP1Score.Text = dblP1Score.ToString("$0.00", Globalization.CultureInfo.InvariantCulture)
         frmPlay.lblP2Score.Text = dblP2Score.ToString("$0.00", Globalization.CultureInfo.InvariantCulture)
         frmPlay.lblP3Score.Text = dblP3Score.ToString("$0.00", Globalization.CultureInfo.InvariantCulture)
         frmPlay.Enabled = True
+        If dblRnds = 30 Then
+            frmFinal.Show()
+        End If
     End Sub
 End Class

@@ -18,6 +18,7 @@ Public MustInherit Class GameTest
         Game.Forms.frmInput = Nothing
         Game.Forms.frmPlay = Nothing
         Game.Forms.frmQuestion = Nothing
+        Game.Forms.frmFinal = Nothing
         Game.Forms.frmScores = Nothing
         dblP1Score = 0
         dblP2Score = 0
