@@ -23,4 +23,9 @@ Public Module GlobalVariables
     ''' </summary>
     Public dblWager(2) As Double
     Public strFinal(0, 2) As String
+    ''' <summary>
+    ''' The folder of saved games: C:\Jeopardy on Windows, elsewhere Jeopardy in the user's home folder.
+    ''' </summary>
+    Public strGameFolder As String = If(Environment.OSVersion.Platform = PlatformID.Win32NT, "C:\Jeopardy",
+        IO.Path.Combine(Environment.GetFolderPath(Environment.SpecialFolder.UserProfile), "Jeopardy"))
 End Module

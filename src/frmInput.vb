@@ -51,10 +51,10 @@ Public Class frmInput
         ' Cancelling or leaving the prompt blank gives an empty name, so the game is written as
         ' ".txt" in the folder. An existing game with the same name is overwritten.
         strSaveName = InputBox("What do you want to call this game?", "Enter Name")
-        If Directory.Exists("C:\Jeopardy") = False Then
-            Directory.CreateDirectory("C:\Jeopardy")
+        If Directory.Exists(strGameFolder) = False Then
+            Directory.CreateDirectory(strGameFolder)
         End If
-        Dim strFile As String = "C:\Jeopardy\" & strSaveName & ".txt"
+        Dim strFile As String = Path.Combine(strGameFolder, strSaveName & ".txt")
         Dim sw As New StreamWriter(strFile)
 
         Dim iCount As Double
@@ -91,16 +91,14 @@ Public Class frmInput
 
     'Updates the open file combo box.
     Private Sub updateCboOpen()
-        If Directory.Exists("C:\Jeopardy") Then
+        If Directory.Exists(strGameFolder) Then
             ' The list is only cleared when the folder exists, so without it the items stay as
             ' they were.
             cboOpen.Items.Clear()
-            For Each foundFile As String In My.Computer.FileSystem.GetFiles("C:\Jeopardy")
-                ' Each path from GetFiles starts with the 12-character "C:\Jeopardy\", so the name
-                ' runs from index 12 to the first dot. For example, "C:\Jeopardy\Round1.txt" has
-                ' its dot at 18, giving length 6 and "Round1". A name with its own dot is cut at
-                ' that dot.
-                Dim strGameName As String = foundFile.Substring(12, foundFile.IndexOf(".") - 12)
+            For Each foundFile As String In My.Computer.FileSystem.GetFiles(strGameFolder)
+                ' Each game is listed by its file name without the extension, so "Round.1.txt"
+                ' gives "Round.1".
+                Dim strGameName As String = Path.GetFileNameWithoutExtension(foundFile)
                 cboOpen.Items.Add(strGameName)
             Next
         End If
@@ -187,7 +185,7 @@ Public Class frmInput
 
     'Opens a game based upon the selected value in the open file combo box.
     Private Sub cboOpen_SelectedIndexChanged(sender As Object, e As EventArgs) Handles cboOpen.SelectedIndexChanged
-        Dim strOpenFile As String = "C:\Jeopardy\" & cboOpen.Text & ".txt"
+        Dim strOpenFile As String = Path.Combine(strGameFolder, cboOpen.Text & ".txt")
         ' A name typed into the combo box with no matching file changes nothing.
         If File.Exists(strOpenFile) Then
             Dim TextParser As New FileIO.TextFieldParser(strOpenFile)
