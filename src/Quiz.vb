@@ -26,44 +26,47 @@ Public Class Quiz
              Dictionary(Of Integer, List(Of Question)))
 
         With objReader
-            'Loop through the questions to create a Question object from each line in the file
-            While Not .EndOfStream
-                ' Split the text line based on commas into an array
-                arrList = New ArrayList
-                ' A line with fewer than five comma-separated parts makes arrList(4) throw. Parts
-                ' after the fifth are ignored, and a field cannot contain a comma.
-                arrList.AddRange(.ReadLine.Split(","))
-                ' asign array elements to the variables, as indicated by the number of expected fields:
-                category = arrList(0)
-                ' Int32.TryParse accepts surrounding spaces, so " 200" becomes 200.
-                value = arrList(1)
-                questionWrongReply = arrList(2)
-                questionCorrectReply = arrList(3)
-                questionAsked = arrList(4)
+            Try
+                'Loop through the questions to create a Question object from each line in the file
+                While Not .EndOfStream
+                    ' Split the text line based on commas into an array
+                    arrList = New ArrayList
+                    ' A line with fewer than five comma-separated parts makes arrList(4) throw. Parts
+                    ' after the fifth are ignored, and a field cannot contain a comma.
+                    arrList.AddRange(.ReadLine.Split(","))
+                    ' asign array elements to the variables, as indicated by the number of expected fields:
+                    category = arrList(0)
+                    ' Int32.TryParse accepts surrounding spaces, so " 200" becomes 200.
+                    value = arrList(1)
+                    questionWrongReply = arrList(2)
+                    questionCorrectReply = arrList(3)
+                    questionAsked = arrList(4)
 
-                ' Add to the Category Dictionary, if not already there:
-                If Not objCategoryDictionary.ContainsKey(category) Then
-                    ' The category is added before the value is checked, so a line whose value is
-                    ' not an integer, such as a header line, still leaves an empty category in the
-                    ' result.
-                    objCategoryDictionary.Add(category, _
-                         New Dictionary(Of Integer, List(Of Question)))
-                End If
-                ' Add to the Dictionary of Values, if value is an integer
-                If Int32.TryParse(value, intValue) Then
-                    objValueDictionary = objCategoryDictionary(category)
-                    If Not objValueDictionary.ContainsKey(intValue) Then
-                        objValueDictionary.Add(intValue, New List(Of Question))
+                    ' Add to the Category Dictionary, if not already there:
+                    If Not objCategoryDictionary.ContainsKey(category) Then
+                        ' The category is added before the value is checked, so a line whose value is
+                        ' not an integer, such as a header line, still leaves an empty category in the
+                        ' result.
+                        objCategoryDictionary.Add(category, _
+                             New Dictionary(Of Integer, List(Of Question)))
                     End If
-                    ' Add the Question to the List of Questions:
-                    objQuestionList = objValueDictionary(intValue)
-                    objQuestion = New Question(questionWrongReply, questionCorrectReply, questionAsked)
-                    ' Lines that repeat a category and value append to the same list, so one slot
-                    ' can hold several questions.
-                    objQuestionList.Add(objQuestion)
-                End If
-            End While
-            .Close()
+                    ' Add to the Dictionary of Values, if value is an integer
+                    If Int32.TryParse(value, intValue) Then
+                        objValueDictionary = objCategoryDictionary(category)
+                        If Not objValueDictionary.ContainsKey(intValue) Then
+                            objValueDictionary.Add(intValue, New List(Of Question))
+                        End If
+                        ' Add the Question to the List of Questions:
+                        objQuestionList = objValueDictionary(intValue)
+                        objQuestion = New Question(questionWrongReply, questionCorrectReply, questionAsked)
+                        ' Lines that repeat a category and value append to the same list, so one slot
+                        ' can hold several questions.
+                        objQuestionList.Add(objQuestion)
+                    End If
+                End While
+            Finally
+                .Close()
+            End Try
         End With
         Return objCategoryDictionary
     End Function

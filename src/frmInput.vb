@@ -48,9 +48,18 @@ Public Class frmInput
         ' than what was last loaded.
         updateValues()
         Dim strSaveName As String
-        ' Cancelling or leaving the prompt blank gives an empty name, so the game is written as
-        ' ".txt" in the folder. An existing game with the same name is overwritten.
+        ' Cancelling or leaving the prompt blank saves nothing. An existing game with the same
+        ' name is overwritten.
         strSaveName = InputBox("What do you want to call this game?", "Enter Name")
+        If strSaveName = "" Then
+            Exit Sub
+        End If
+        ' A name holding a character that no file name can hold, such as "/", is refused, so the
+        ' game stays in the folder.
+        If strSaveName.IndexOfAny(Path.GetInvalidFileNameChars()) >= 0 Then
+            MsgBox("""" & strSaveName & """ cannot be used as a file name. Please choose another name.", MsgBoxStyle.Exclamation, "Save Current Game")
+            Exit Sub
+        End If
         If Directory.Exists(strGameFolder) = False Then
             Directory.CreateDirectory(strGameFolder)
         End If
@@ -196,7 +205,7 @@ Public Class frmInput
             Dim iCount As Double = 0
             Dim currentRow As String()
             While (iCount < 6)
-                ' An error on one row is ignored and the loop still moves to the next category.
+                ' An error on one row is reported and the loop still moves to the next category.
                 ' Fields not yet assigned from that row keep whatever the arrays held before.
                 Try
                     currentRow = TextParser.ReadFields()
@@ -211,22 +220,27 @@ Public Class frmInput
                     strAnswers(iCount, 3) = currentRow(8)
                     strAnswers(iCount, 4) = currentRow(9)
                 Catch exc As Exception
+                    MsgBox("Category " & iCount + 1 & " of this game could not be read, so some of its boxes keep what they held before.", MsgBoxStyle.Exclamation, "Open Saved Games")
                 End Try
                 iCount = iCount + 1
             End While
-            ' These two reads have no Try, so a missing or short category or final line throws
-            ' here.
-            currentRow = TextParser.ReadFields()
-            strCat1 = currentRow(0)
-            strCat2 = currentRow(1)
-            strCat3 = currentRow(2)
-            strCat4 = currentRow(3)
-            strCat5 = currentRow(4)
-            strCat6 = currentRow(5)
-            currentRow = TextParser.ReadFields()
-            strFinal(0, 0) = currentRow(0)
-            strFinal(0, 1) = currentRow(1)
-            strFinal(0, 2) = currentRow(2)
+            ' A missing or short category or final line is reported in the same way, and the file
+            ' is still closed.
+            Try
+                currentRow = TextParser.ReadFields()
+                strCat1 = currentRow(0)
+                strCat2 = currentRow(1)
+                strCat3 = currentRow(2)
+                strCat4 = currentRow(3)
+                strCat5 = currentRow(4)
+                strCat6 = currentRow(5)
+                currentRow = TextParser.ReadFields()
+                strFinal(0, 0) = currentRow(0)
+                strFinal(0, 1) = currentRow(1)
+                strFinal(0, 2) = currentRow(2)
+            Catch exc As Exception
+                MsgBox("The category names or the final question of this game could not be read, so some of their boxes keep what they held before.", MsgBoxStyle.Exclamation, "Open Saved Games")
+            End Try
 
             TextParser.Close()
             txtCat1.Text = strCat1
