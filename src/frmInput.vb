@@ -63,8 +63,7 @@ Public Class frmInput
         If Directory.Exists(strGameFolder) = False Then
             Directory.CreateDirectory(strGameFolder)
         End If
-        Dim strFile As String = Path.Combine(strGameFolder, strSaveName & ".txt")
-        Dim sw As New StreamWriter(strFile)
+        Dim sw As New StreamWriter(Path.Combine(strGameFolder, strSaveName & ".txt"))
 
         Dim iCount As Double
         For iCount = 0 To 5
